@@ -1,0 +1,4 @@
+Partial Class Relatorio_SAS15
+    Inherits Telerik.Reporting.Report
+
+End Class
