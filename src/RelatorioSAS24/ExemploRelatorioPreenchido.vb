@@ -1,6 +1,6 @@
 Imports System.IO
 Imports Telerik.Reporting
-Imports MilaLia.Reporting
+Imports InovarMais.Reporting
 
 Namespace RelatorioSAS24
     Public Class ExemploRelatorioPreenchido

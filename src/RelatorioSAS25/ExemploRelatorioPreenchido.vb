@@ -1,5 +1,5 @@
 Imports System.Drawing
-Imports MilaLia.Reporting
+Imports InovarMais.Reporting
 Imports RelatoriosSASE.RelatorioSAS25
 Namespace RelatorioSAS25
 Public Class ExemploRelatorioPreenchido

@@ -3,7 +3,7 @@ Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 Imports System.IO
 Imports System.Windows.Forms
-Imports MilaLia.Reporting
+Imports InovarMais.Reporting
 
 
 Namespace RelatorioST17
