@@ -51,9 +51,6 @@ Namespace Global.Telerik.Reporting.Drawing
         Public Property Top As Unit
         Public Property Bottom As Unit
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(left As Unit, right As Unit, top As Unit, bottom As Unit)
             Me.Left = left
             Me.Right = right
