@@ -327,7 +327,7 @@ Public Class Relatorio_Testes
         Me.TextBox8.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.999999761581421R), Telerik.Reporting.Drawing.Unit.Cm(0.79969960451126099R))
-        Me.TextBox8.Value = "TextBox8"
+        Me.TextBox8.Value = "ISBN"
         '
         'Relatorio_Testes
         '

@@ -59,12 +59,15 @@ Public Class RelatoriosExistentesTests
     <Fact>
     Public Sub TestesListLongerThanAPageCarriesOnWithTheHeaderOnEveryPage()
         Dim lista = Enumerable.Range(1, 80).Select(Function(i) New RelatorioTestes.Testes With {
-            .NomeEscola = "Escola Leste 9", .ISBN = "ISBN-" & i, .Titulo = "Titulo " & i, .Disciplina = "Disc " & i, .Ativo = "Sim"}).ToList()
+            .NomeEscola = "Escola Leste 9", .ISBN = "978-" & i, .Titulo = "Titulo " & i, .Disciplina = "Disc " & i, .Ativo = "Sim"}).ToList()
         Dim paginas = Pdf.Paginas((New Relatorio_Testes With {.DataSource = lista}).ToPDF())
 
         Assert.True(paginas.Count > 1)
+        ' The group header captions the ISBN column.
+        Assert.Contains("ISBN", paginas(0))
+        Assert.DoesNotContain("TextBox8", paginas(0))
         Assert.All(paginas, Sub(pagina) Assert.Contains("Escola Leste 9", pagina))
-        Assert.Contains("ISBN-80", paginas.Last())
+        Assert.Contains("978-80", paginas.Last())
         Assert.Contains("Titulo 80", paginas.Last())
     End Sub
 

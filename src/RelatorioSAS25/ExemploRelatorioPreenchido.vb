@@ -12,6 +12,7 @@ Public Class ExemploRelatorioPreenchido
         Dim conv As New ImageConverter
         ' Yields the encoded image bytes; all three logos share this one array.
         Dim bytes As Object = conv.ConvertTo(imagem1, GetType(Byte()))
+        imagem1.Dispose()
 
 
         With Dados
@@ -19,7 +20,7 @@ Public Class ExemploRelatorioPreenchido
             .Morada = "Morada Qualquer"
             .Telefone = "Telefone Qualquer"
 
-            .NomeRelatorio = "SAS18"
+            .NomeRelatorio = "SAS25"
             .DataImpresso = "Impresso em " & DateTime.Now.ToString("dd-MM-yyyy HH:mm")
             .Fax = "123456789"
             .EMail = "Mail@qualquer.pt"

@@ -56,6 +56,7 @@ Public Class ExemploRelatorioPreenchido
         Dim converter As System.Drawing.ImageConverter = New System.Drawing.ImageConverter()
         ' The encoded image bytes become the left logo.
         Dim result As Object = converter.ConvertTo(img, GetType(Byte()))
+        img.Dispose()
 
         With data
             .LogotipoEsq = result

@@ -199,13 +199,14 @@ Namespace RelatorioSS21
             ' Turns the image into a byte array, the form the LogotipoEsq, LogotipoCentro and
             ' LogotipoDir properties take.
             Dim imgArray As Object = _imageConverter.ConvertTo(Logo, GetType(Byte()))
+            Logo.Dispose()
 
 
             With (ODS)
                 .NomeEscola = "Escola abc"
                 .Morada = "Morada Qualquer"
                 .Telefone = "Telefone Qualquer"
-                .NomeRelatorio = "SAS24"
+                .NomeRelatorio = "SS21"
                 ' The format gives day-month-year with 24-hour time, for example "Impresso em
                 ' 05-03-2024 14:07".
                 .DataImpresso = "Impresso em " + System.DateTime.Now.ToString("dd-MM-yyyy HH:mm")

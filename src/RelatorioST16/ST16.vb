@@ -53,6 +53,7 @@ Namespace RelatorioST16
             ' any PDF is written.
             Dim Conversor As New ImageConverter
             Dim ArrayImagem = Conversor.ConvertTo(ImagemTR, GetType(Byte()))
+            ImagemTR.Dispose()
 
             'Declaração das variáveis necessárias
             Dim inst As New RelatorioST16.ST16

@@ -61,6 +61,7 @@ Namespace RelatorioST17
             ' ConvertTo returns Object, so assigning it to the Byte() logo relies on implicit
             ' conversion.
             Dim ArrayImagem = Conversor.ConvertTo(ImagemTR, GetType(Byte()))
+            ImagemTR.Dispose()
 
             'Exemplo do preenchimento de variáveis do relatório, de modo a preencher o documento
 

@@ -266,6 +266,7 @@ Namespace RelatorioT001
             ' ConvertTo returns Object, and the DirectCast calls below recover the Byte array. The
             ' bytes hold the image in an encoded file format, not a raw grid of pixels.
             Dim pixels = converter.ConvertTo(Imagem, GetType(Byte()))
+            Imagem.Dispose()
 
 
             '------Depois da conversão para pixels é só fazer uma associação em Rep.Designer ao Logotipo
