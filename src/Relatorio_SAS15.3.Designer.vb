@@ -1,4 +1,0 @@
-Partial Class Relatorio_SAS15
-    Inherits Telerik.Reporting.Report
-
-End Class
