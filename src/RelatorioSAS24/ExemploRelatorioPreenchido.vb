@@ -13,12 +13,12 @@ Namespace RelatorioSAS24
             Dim Relatorio As New Relatorio_SAS24
             Dim listaRegistos As New List(Of ODSSas24) 'Gera-se uma lista a forçar 3 paginas
 
-            ' LawBook runs 1 to 3 and serves as both IdAluno and Processo; both are String
+            ' The counter runs 1 to 3 and serves as both IdAluno and Processo; both are String
             ' properties, so each integer becomes its text, e.g. 2 becomes "2".
-            For LawBook As Integer = 1 To 3
+            For IdAluno As Integer = 1 To 3
                 Dim obj As New ODSSas24
                 With obj
-                    .IdAluno = LawBook
+                    .IdAluno = IdAluno
                     .NomeEscola = "Escola abc"
                     .Morada = "Morada Qualquer"
                     .Telefone = "Telefone Qualquer"
@@ -36,7 +36,7 @@ Namespace RelatorioSAS24
                     .Titulo = "Titulo "
                     .Disciplina = "Disciplina "
                     .DataRequisicao = "xx-xx-xxxx"
-                    .Processo = LawBook
+                    .Processo = IdAluno
                 End With
 
                 listaRegistos.Add(obj)
