@@ -195,10 +195,10 @@ Namespace RelatorioSS21
             ' Relative path, resolved against the working directory; Image.FromFile throws if the
             ' file is missing or not a readable image.
             Dim Logo As Image = Image.FromFile("imagem.png")
-            Dim _imageConverter As ImageConverter = New ImageConverter()
+            Dim Conversor As ImageConverter = New ImageConverter()
             ' Turns the image into a byte array, the form the LogotipoEsq, LogotipoCentro and
             ' LogotipoDir properties take.
-            Dim imgArray As Object = _imageConverter.ConvertTo(Logo, GetType(Byte()))
+            Dim imgArray As Object = Conversor.ConvertTo(Logo, GetType(Byte()))
             Logo.Dispose()
 
 
@@ -218,8 +218,8 @@ Namespace RelatorioSS21
 
             ' Fills 90 rows; appending the index keeps each row's text distinct in the output.
             For i As Integer = 1 To 90
-                Dim Certificado As New ODSSs21.Manuais
-                With (Certificado)
+                Dim Manual As New ODSSs21.Manuais
+                With (Manual)
                     .Disciplina = "Disciplina dgdfgfdgfdgf sdfsdfdsfdsfds fdgfdgfdgdfgfd fdgdfg uytutuyt" + CStr(i)
                     .Titulo = "Titulo " + CStr(i)
                     .Ano = "1"
@@ -227,7 +227,7 @@ Namespace RelatorioSS21
                     .ISBN = "xxxx-xxx-x-xxxx-x"
                     .NomeEscola = "Nome da Escola XPTO 123456789 Completo"
                 End With
-                ODS.Lista.Add(Certificado)
+                ODS.Lista.Add(Manual)
 
             Next i
 
