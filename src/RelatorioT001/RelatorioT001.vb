@@ -291,7 +291,7 @@ Namespace RelatorioT001
                     .Fax = "123456789"
                     .EMail = "Mail@qualquer.pt"
                     .FaxFor = "12345"
-                    .NomeFor = "" & "For " & i
+                    .NomeFor = "For " & i
                     .EmailFor = "f@f.pt"
                     .IBAN = "1"
                     .MoradaFor = "sdfdsfd"

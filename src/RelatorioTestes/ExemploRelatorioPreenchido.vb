@@ -24,7 +24,7 @@ Public Class ExemploRelatorioPreenchido
             Teste.EMail = "Mail@qualquer.pt"
             Teste.Disciplina = "Disciplina sdfsdfgsdfd gdfgfdgdfggfgdf fdgdfgfdgfgfdgfdgfd dfgdfgdfgfdgdfgfdgfd"
             Teste.Titulo = "Titulo gdfgdfgdfgfdg 243543534 fdgdfgdfgdgfd jiljilkkjlkj fghfghfghfhfg"
-            Teste.Ano = CStr(1)
+            Teste.Ano = "1"
             Teste.Ativo = "Sim"
             Teste.ISBN = "xxxx-xxx-x-xxxx"
             LS.Add(Teste)
